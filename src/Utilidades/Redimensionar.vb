@@ -37,11 +37,17 @@ Namespace Global.Utilidades
             Reunir(formulario, controles)
             Dim limites As List(Of Rectangle) = controles.ConvertAll(Function(c) c.Bounds)
             Dim fuentes As List(Of Font) = controles.ConvertAll(Function(c) c.Font)
+            ' A form that scales itself when its font changes would undo the size given, so the
+            ' fonts change first.
+            If cambiarFuente Then
+                For i As Integer = 0 To controles.Count - 1
+                    controles(i).Font = New Font(fuentes(i).FontFamily, CSng(fuentes(i).Size * Math.Min(fx, fy)), fuentes(i).Style, fuentes(i).Unit)
+                Next
+            End If
             formulario.Size = New Size(CInt(anchoDestino), CInt(altoDestino))
-            For i As Integer = 0 To controles.Count - 1
+            For i As Integer = 1 To controles.Count - 1
                 Dim r As Rectangle = limites(i)
-                If i > 0 Then controles(i).SetBounds(CInt(r.X * fx), CInt(r.Y * fy), CInt(r.Width * fx), CInt(r.Height * fy))
-                If cambiarFuente Then controles(i).Font = New Font(fuentes(i).FontFamily, CSng(fuentes(i).Size * Math.Min(fx, fy)), fuentes(i).Style, fuentes(i).Unit)
+                controles(i).SetBounds(CInt(r.X * fx), CInt(r.Y * fy), CInt(r.Width * fx), CInt(r.Height * fy))
             Next
         End Sub
 
