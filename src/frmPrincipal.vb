@@ -394,12 +394,10 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         Dim codCut2 As String = ""
         Dim codCut3 As String = ""
 
-        ' A sequence with no separator has UBound 0, so even its first field is dropped and all
-        ' five bytes become Chr(0).
-        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) > 0 Then codEsc = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(0)
-        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) > 1 Then codCut0 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(1)
-        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) > 2 Then codCut1 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(2)
-        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) > 3 Then codCut2 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(3)
+        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) >= 0 Then codEsc = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(0)
+        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) >= 1 Then codCut0 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(1)
+        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) >= 2 Then codCut1 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(2)
+        If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) >= 3 Then codCut2 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(3)
         If UBound(Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))) >= 4 Then codCut3 = Split(secuencia, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786))(4)
 
         ' Missing or non-numeric fields give Val 0, so Chr(0) is sent in their place. For fields
