@@ -45,4 +45,15 @@ Public Class PanelTactilTests
             Assert.Empty(Mostrados(panel))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SinArgumentosLeeLaMaquinaYElIdiomaDeLaBaseDeDatos()
+        CrearBaseDatos("UPDATE configuracion SET idIdioma = 'EN'; INSERT INTO Traducciones VALUES ('EN', 'frmSelImpresora', 'Label1', 'Printers'); UPDATE Dimensiones SET ancho = 800, alto = 600;")
+        Using f As New CodigoQR.frmSelImpresora()
+            Assert.Equal(New Size(800, 600), f.Size)
+            Assert.Equal("Printers", f.Label1.Text)
+            f.Show()
+            Assert.Equal(Impresoras.InstalledPrinters.Cast(Of String), Mostrados(f.PanelTactilImpresoras).Select(Function(o) o.TextoBoton))
+        End Using
+    End Sub
 End Class

@@ -76,6 +76,22 @@ Public Class frmPrincipalTests
                  End Sub)
     End Sub
 
+    ''' <summary>Clicks Imprimir on f and, once frmSelImpresora opens, picks Ticket in it and runs eleccion.</summary>
+    Private Shared Sub Imprimir(ByVal f As CodigoQR.frmPrincipal, ByVal eleccion As Action(Of CodigoQR.frmSelImpresora))
+        Using reloj As New Timer With {.Interval = 200}
+            AddHandler reloj.Tick, Sub()
+                                       Dim sel = Application.OpenForms.OfType(Of CodigoQR.frmSelImpresora).FirstOrDefault()
+                                       If sel Is Nothing Then Return
+                                       reloj.Stop()
+                                       Dim ticket = sel.PanelTactilImpresoras.Controls.OfType(Of Panel).Single.Controls.Cast(Of PanelTactil.ObjetoPanel).Single(Function(o) o.Valor = "Ticket")
+                                       ticket.Controls.OfType(Of Button).Single.PerformClick()
+                                       eleccion(sel)
+                                   End Sub
+            reloj.Start()
+            f.cmdImprimir.PerformClick()
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(1)>
     <InlineData(2)>
@@ -83,20 +99,27 @@ Public Class frmPrincipalTests
         Con("https://example.com", Sub(f)
             Generar(f)
             Dim antes As Long = Tamaño()
-            Using eleccion As New Timer With {.Interval = 200}
-                AddHandler eleccion.Tick, Sub()
-                                              Dim sel = Application.OpenForms.OfType(Of CodigoQR.frmSelImpresora).FirstOrDefault()
-                                              If sel Is Nothing Then Return
-                                              eleccion.Stop()
-                                              Dim ticket = sel.PanelTactilImpresoras.Controls.OfType(Of Panel).Single.Controls.Cast(Of PanelTactil.ObjetoPanel).Single(Function(o) o.Valor = "Ticket")
-                                              ticket.Controls.OfType(Of Button).Single.PerformClick()
-                                              sel.txtCopias.Text = copias
-                                              sel.cmdImprimir.PerformClick()
-                                          End Sub
-                eleccion.Start()
-                f.cmdImprimir.PerformClick()
-            End Using
+            Imprimir(f, Sub(sel)
+                            sel.txtCopias.Text = copias
+                            sel.cmdImprimir.PerformClick()
+                        End Sub)
             Assert.Equal(copias, Paginas(Ticket(antes, Function(b) Paginas(b) >= copias)))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalirDelSelectorCancelaYNoImprime()
+        Con("https://example.com", Sub(f)
+            Generar(f)
+            Dim antes As Long = Tamaño()
+            Dim elegido As CodigoQR.frmSelImpresora = Nothing
+            Imprimir(f, Sub(sel)
+                            elegido = sel
+                            sel.bt_salir_obs.PerformClick()
+                        End Sub)
+            Assert.Equal(DialogResult.Cancel, elegido.DialogResult)
+            Threading.Thread.Sleep(2000)
+            Assert.Equal(antes, Tamaño())
                  End Sub)
     End Sub
 
@@ -107,6 +130,64 @@ Public Class frmPrincipalTests
             Dim antes As Long = Tamaño()
             f.CortarTicket("Ticket", "27" & separador & "105" & separador & "200", "")
             Assert.Equal(New Byte() {27, 105, 200, 0, 0}, Ticket(antes, Function(b) b.Length >= 5))
+                 End Sub)
+    End Sub
+
+    ''' <summary>Raises on the control one of the events that only the window system raises, such as OnClick or OnResizeEnd.</summary>
+    Private Shared Sub Lanzar(ByVal control As Control, ByVal metodo As String)
+        control.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ElIconoMuestraElNombreDelPlugin()
+        Con("", Sub(f)
+            Lanzar(f.pic_icono, "OnClick")
+            Assert.Equal("CodigoQR", f.lblDll.Text)
+            Assert.True(f.lblDll.Visible)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VolverCierraLaUnicaInstanciaYLaSiguienteEsNueva()
+        Dim bd = CrearBaseDatos()
+        Dim f = CodigoQR.frmPrincipal.Instance(bd._conexion, Disco, Procesador, "ES")
+        f.Show()
+        Assert.Same(f, CodigoQR.frmPrincipal.Instance(bd._conexion, Disco, Procesador, "ES"))
+        f.bt_salir_obs.PerformClick()
+        Assert.True(f.IsDisposed)
+        Dim nueva = CodigoQR.frmPrincipal.Instance(bd._conexion, Disco, Procesador, "ES")
+        Assert.NotSame(f, nueva)
+        nueva.Show()
+        nueva.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnCambioDeTamañoAManoEscalaLosControles()
+        Con("", Sub(f)
+            Dim controles As New List(Of Control)
+            Dim pendientes As New Queue(Of Control)(f.Controls.Cast(Of Control))
+            Do While pendientes.Count > 0
+                Dim control As Control = pendientes.Dequeue()
+                controles.Add(control)
+                For Each hijo As Control In control.Controls
+                    pendientes.Enqueue(hijo)
+                Next
+            Loop
+            Dim antes = controles.ConvertAll(Function(c) c.Bounds)
+            Lanzar(f, "OnResizeBegin")
+            f.Size = New Size(768, 576)
+            Lanzar(f, "OnResizeEnd")
+            Assert.Equal(New Size(768, 576), f.Size)
+            For i As Integer = 0 To controles.Count - 1
+                Dim r As Rectangle = antes(i)
+                Dim escalado As New Rectangle(CInt(r.X * 0.75), CInt(r.Y * 0.75), CInt(r.Width * 0.75), CInt(r.Height * 0.75))
+                ' An auto-sized control takes the size of its scaled font instead.
+                If controles(i).AutoSize Then
+                    Assert.Equal(escalado.Location, controles(i).Location)
+                Else
+                    Assert.Equal(escalado, controles(i).Bounds)
+                End If
+            Next
                  End Sub)
     End Sub
 End Class
