@@ -236,12 +236,12 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
             ' key. Otherwise its first character is typed.
             If CallByName(c.Tag, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(565), CallType.Get) > 1 Then
                 If c.Tag = "Esp" Then
-                    ' Code 8 removes the last character below, so the "Esp" tag acts as a removal.
-                    teclaASCII = 8
-                ElseIf c.Tag = "Borrar" Then
-                    ' Code 32 is appended as a character below, so both keys tagged "Borrar" add a
-                    ' space.
+                    ' Code 32 is appended as a character below, so the "Esp" key adds a space.
                     teclaASCII = 32
+                ElseIf c.Tag = "Borrar" Then
+                    ' Code 8 removes the last character below, so both keys tagged "Borrar" act as
+                    ' a removal.
+                    teclaASCII = 8
                 End If
             Else
                 ' For a one-character tag such as "Ñ", Asc gives its code in the current code page
@@ -381,6 +381,8 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         y += 60
 
         ev.Graphics.DrawString(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1035), font, System.Drawing.Brushes.Black, 0, y)
+        font.Dispose()
+        centeredStringFormat.Dispose()
 
     End Sub
     ''' <summary>
@@ -545,14 +547,18 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         Dim strConn As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1400) + Application.StartupPath + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1600)
         Dim Conexion1 As OleDbConnection = New OleDbConnection(strConn)
         Conexion1.Open()
-        Dim tmp As ConexionBD = New ConexionBD(Conexion1)
-        Dim cId1 As DataTableReader = tmp.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1631))
-        If cId1.Read Then
-            disco = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1692))
-            procesador = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1703))
-        End If
-        ' The connection is closed here, so only the values read are kept.
-        Conexion1.Close()
+        Try
+            Dim tmp As ConexionBD = New ConexionBD(Conexion1)
+            Dim cId1 As DataTableReader = tmp.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1631))
+            If cId1.Read Then
+                disco = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1692))
+                procesador = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1703))
+            End If
+        Finally
+            ' The connection is closed here, also when a value fails to convert, so only the
+            ' values read are kept.
+            Conexion1.Close()
+        End Try
     End Sub
 
 

@@ -174,14 +174,17 @@ Public Class frmSelImpresora
         Dim cadenaconexionI As String = "Provider = Microsoft.ACE.OLEDB.12.0;Data Source = " & Application.StartupPath & "\Hosteleria.mdb"
         Dim conexionI As OleDb.OleDbConnection = New OleDb.OleDbConnection(cadenaconexionI)
         conexionI.Open()
-        Dim objConexion As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionI)
-        Dim dt As DataTableReader
-        dt = objConexion.ConsultaBD_DataTableReader("select discoUSB, ProcesadorCPU from TablaPrincipal")
-        If dt.Read Then
-            disco = dt("discoUSB")
-            procesador = dt("ProcesadorCPU")
-        End If
-        conexionI.Close()
+        Try
+            Dim objConexion As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionI)
+            Dim dt As DataTableReader
+            dt = objConexion.ConsultaBD_DataTableReader("select discoUSB, ProcesadorCPU from TablaPrincipal")
+            If dt.Read Then
+                disco = dt("discoUSB")
+                procesador = dt("ProcesadorCPU")
+            End If
+        Finally
+            conexionI.Close()
+        End Try
     End Sub
 
     Private Sub frmSelImpresora_ResizeBegin(sender As Object, e As EventArgs) Handles Me.ResizeBegin
@@ -406,9 +409,9 @@ Public Class frmSelImpresora
             Dim boton As Button = tecla
             Dim caracter As Char
 
-            ' Every keypad Tag set in the designer is one character long, so presses take the Else
-            ' branch.
-            If boton.Tag.Length > 1 Then
+            ' Every keypad Tag set in the designer is one character long; the clear key "x" is
+            ' taken here too, so that it removes a character instead of being filtered as a digit.
+            If boton.Tag.Length > 1 Or boton.Tag = "x" Then
                 ' Comprobamos que es un caracter alfabetico o un punto.
                 If boton.Tag = "x" Then
                     codigoAscii = 8

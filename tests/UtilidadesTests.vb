@@ -53,6 +53,9 @@ Public Class UtilidadesTests
                 f.EscribirTeclado(New Button With {.Tag = tecla})
             Next
             Assert.Equal("23", f.txtCopias.Text)
+            ' The keypad's clear key "x" removes the last digit.
+            f.Button9.PerformClick()
+            Assert.Equal("2", f.txtCopias.Text)
         End Using
     End Sub
 End Class
