@@ -5,21 +5,17 @@
 ' and paper-cut sequence and preloads the address. Keyboard buttons type into the last focused
 ' text box through EscribirTeclado. Printing draws each copy through imprimirZENLETOR_PrintPage
 ' and follows it with CortarTicket. The shared Instance property keeps a single open form.
-Imports System.ComponentModel
 Imports System.Data.OleDb
 Imports Utilidades
-Imports System.IO
-Imports System.IO.Ports
 Imports System.Drawing.Printing
-Imports ThoughtWorks.QRCode
 
 
 Public Class frmPrincipal
 
     ''' <summary>
-    ''' Database helper used by every query. Inside EscribirTeclado a local named c hides it.
+    ''' Database helper used by every query.
     ''' </summary>
-    Dim c As ConexionBD
+    Dim objConexion As ConexionBD
     ''' <summary>
     ''' Set only when txtUrl gets focus and never cleared, so keyboard buttons keep typing into it
     ''' after a button click takes the focus away.
@@ -29,16 +25,16 @@ Public Class frmPrincipal
     ''' ToArgb of opaque white is -1 (&amp;HFFFFFFFF). The value is kept as an Integer and turned
     ''' back into a Color for the QR background.
     ''' </summary>
-    Private colorBlanco As Integer = Color.FromArgb(255, 255, 255, 255).ToArgb()
+    Private colorBlanco As Integer = Color.White.ToArgb()
     ''' <summary>
     ''' Opaque black as ARGB is &amp;HFF000000, which is -16777216. It is used as the QR foreground.
     ''' </summary>
-    Private colorNegro As Integer = Color.FromArgb(255, 0, 0, 0).ToArgb()
+    Private colorNegro As Integer = Color.Black.ToArgb()
 
     Private conexionPrincipal As OleDbConnection
     Private conexionInformes As OleDbConnection
     Private redimensionador As Redimensionar
-    Private col As Colorear
+    Private colorForm As Colorear
     Private strDisco As String
     Private strProcesador As String
     ''' <summary>
@@ -57,15 +53,15 @@ Public Class frmPrincipal
 
 
     ''' <summary>
-    ''' Order matters: col, redimensionador and idioma must be set before lanzarPrincipal uses them,
+    ''' Order matters: colorForm, redimensionador and idioma must be set before lanzarPrincipal uses them,
     ''' and conexionPrincipal before obtenerNombreBD reads its DataSource.
     ''' </summary>
     Public Sub New(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String)
         Me.conexionPrincipal = conexion
-        Me.c = New ConexionBD(conexionPrincipal)
+        Me.objConexion = New ConexionBD(conexionPrincipal)
         Me.strDisco = disco
         Me.strProcesador = proc
-        Me.col = New Colorear(conexionPrincipal, strDisco, strProcesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(2788) + Me.GetType.ToString)
+        Me.colorForm = New Colorear(conexionPrincipal, strDisco, strProcesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(2788) + Me.GetType.ToString)
         Me.redimensionador = New Redimensionar(conexionPrincipal, strDisco, strProcesador)
         Me.idioma = idiomaTrad
         Me.discoProcesador = strDisco + strProcesador
@@ -76,7 +72,7 @@ Public Class frmPrincipal
 
         ' When the lowercased connection string contains either fragment, the form switches to
         ' conexionEspecial and replaces the default modoAdmin value.
-        If LCase(c._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3642)) Or LCase(c._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3651)) Then
+        If LCase(objConexion._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3642)) Or LCase(objConexion._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3651)) Then
             Me.conexionEspecial = True
             modoAdmin = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3664)
         End If
@@ -91,10 +87,10 @@ Public Class frmPrincipal
         ' Fills strDisco and strProcesador by reference before they are passed to the resizer and
         ' colouring helpers.
         ObtenerDisco_Procesador(strDisco, strProcesador)
-        c = ConexionBD.AbrirConexion
-        Me.conexionPrincipal = c._conexion
+        objConexion = ConexionBD.AbrirConexion
+        Me.conexionPrincipal = objConexion._conexion
         Me.redimensionador = New Redimensionar(conexionPrincipal, strDisco, strProcesador)
-        Me.col = New Colorear(conexionPrincipal, strDisco, strProcesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(2788) + Me.GetType.ToString)
+        Me.colorForm = New Colorear(conexionPrincipal, strDisco, strProcesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(2788) + Me.GetType.ToString)
         Me.discoProcesador = strDisco + strProcesador
         AbroConexionInformes()
         nombreBD = obtenerNombreBD()
@@ -102,7 +98,7 @@ Public Class frmPrincipal
         ' Default language, kept when the query returns no row or a null value.
         idioma = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1038)
 
-        Dim rs As DataTableReader = c.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3681))
+        Dim rs As DataTableReader = objConexion.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3681))
         If rs.Read Then
             ' IIf evaluates both branches, so the column is read even when it is null. Only the
             ' chosen value is kept.
@@ -112,7 +108,7 @@ Public Class frmPrincipal
         ' screen with it.
         lanzarPrincipal()
 
-        If LCase(c._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3642)) Or LCase(c._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3651)) Then
+        If LCase(objConexion._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3642)) Or LCase(objConexion._conexion.ConnectionString()).Contains(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3651)) Then
             Me.conexionEspecial = True
             modoAdmin = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(3664)
         End If
@@ -122,7 +118,7 @@ Public Class frmPrincipal
 Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Rebuilds the helper over the same conexionPrincipal before the first queries of
         ' PantallaInicial.
-        c = New ConexionBD(conexionPrincipal)
+        objConexion = New ConexionBD(conexionPrincipal)
         PantallaInicial()
 
     End Sub
@@ -134,7 +130,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     Public Function ObtenerNomEmpresa() As String
 
         Dim resultado As String = ""
-        Dim rs As DataTableReader = c.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(38))
+        Dim rs As DataTableReader = objConexion.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(38))
         If rs.Read Then
             resultado = IIf(IsDBNull(rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(83))), "", rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(83)))
         End If
@@ -148,7 +144,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     Public Function ObtenerUrlQR() As String
 
         Dim resultado As String = ""
-        Dim rs As DataTableReader = c.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(96))
+        Dim rs As DataTableReader = objConexion.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(96))
         If rs.Read Then
             resultado = IIf(IsDBNull(rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(199))), "", rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(199)))
         End If
@@ -186,7 +182,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
                    A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(321)
 
 
-        Dim rs As DataTableReader = c.ConsultaBD_DataTableReader(sql)
+        Dim rs As DataTableReader = objConexion.ConsultaBD_DataTableReader(sql)
         If rs.Read Then
             Me.terminal = rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(324))
         End If
@@ -201,7 +197,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     Public Function obtenerSecuenciaCorte() As String
         ObtenerTerminal()
         Dim strSQL As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(341) + Replace(Me.terminal, "'", "''") + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(501)
-        Dim rs As DataTableReader = c.ConsultaBD_DataTableReader(strSQL)
+        Dim rs As DataTableReader = objConexion.ConsultaBD_DataTableReader(strSQL)
         Dim resultado As String = ""
         If rs.Read Then
             resultado = IIf(IsDBNull(rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(534))), "", rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(534)))
@@ -223,22 +219,22 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         If oControl IsNot Nothing Then
             ' When the whole text is selected it is replaced, not appended to. For an empty box
             ' both lengths are 0, so it is simply cleared again.
-            If CType(oControl, TextBox).SelectionLength = CType(oControl, TextBox).Text.Length Then
-                CType(oControl, TextBox).Text = ""
+            If oControl.SelectionLength = oControl.Text.Length Then
+                oControl.Text = ""
             End If
 
             ' Moves the caret to the end, because keys always add or remove at the end of the
             ' text.
-            CType(oControl, TextBox).SelectionStart = CType(oControl, TextBox).Text.Length
+            oControl.SelectionStart = oControl.Text.Length
 
-            Dim c As Button = CType(tecla, Button)
+            Dim boton As Button = CType(tecla, Button)
             ' When the value read by name from the tag exceeds 1, the tag is treated as a word
             ' key. Otherwise its first character is typed.
-            If CallByName(c.Tag, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(565), CallType.Get) > 1 Then
-                If c.Tag = "Esp" Then
+            If CallByName(boton.Tag, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(565), CallType.Get) > 1 Then
+                If boton.Tag = "Esp" Then
                     ' Code 32 is appended as a character below, so the "Esp" key adds a space.
                     teclaASCII = 32
-                ElseIf c.Tag = "Borrar" Then
+                ElseIf boton.Tag = "Borrar" Then
                     ' Code 8 removes the last character below, so both keys tagged "Borrar" act as
                     ' a removal.
                     teclaASCII = 8
@@ -246,7 +242,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
             Else
                 ' For a one-character tag such as "Ñ", Asc gives its code in the current code page
                 ' and Chr turns it back into the same character.
-                Dim ch As Char = CType(c.Tag, Char)
+                Dim ch As Char = CType(boton.Tag, Char)
                 teclaASCII = Asc(ch)
             End If
 
@@ -271,12 +267,12 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     Private Sub oControl_GotFocus(sender As Object, e As EventArgs) Handles txtUrl.GotFocus
         oControl = CType(sender, TextBox)
         ' Highlights the box with the focus colour. LostFocus restores the normal text box colour.
-        txtUrl.BackColor = col.ObtenerColor_Foco
+        txtUrl.BackColor = colorForm.ObtenerColor_Foco
 
     End Sub
 
     Private Sub oControl_LostFocus(sender As Object, e As EventArgs) Handles txtUrl.LostFocus
-        txtUrl.BackColor = col.ObtenercolorTextBox
+        txtUrl.BackColor = colorForm.ObtenercolorTextBox
     End Sub
 
     ''' <summary>
@@ -294,9 +290,9 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
             enc.QRCodeEncodeMode = ThoughtWorks.QRCode.Codec.QRCodeEncoder.ENCODE_MODE.BYTE
             ' Each QR module is drawn 6 pixels wide, so a 25-module code becomes a 150-pixel
             ' bitmap.
-            enc.QRCodeScale = (CInt(6))
+            enc.QRCodeScale = 6
             ' Version 0 leaves the symbol size for the library to choose from the data length.
-            enc.QRCodeVersion = (0)
+            enc.QRCodeVersion = 0
 
             enc.QRCodeBackgroundColor = Color.FromArgb(colorBlanco)
             enc.QRCodeForegroundColor = Color.FromArgb(colorNegro)
@@ -304,12 +300,12 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
             Try
                 imgQR.Image = enc.Encode(txtUrl.Text, System.Text.Encoding.UTF8)
                 ' The old rows are deleted before the insert, so only the latest address is kept.
-                c.Delete_BD_Local(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(711), "", False, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(744))
+                objConexion.Delete_BD_Local(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(711), "", False, A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(744))
                 ' Single quotes are doubled so an address such as a'b stays inside the SQL literal
                 ' as a''b.
                 Dim insercion As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(773) + Replace(txtUrl.Text, "'", "''") + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(786)
                 insercion = insercion + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(789)
-                c.Insert_BD_Local(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(711), insercion, "", False, "")
+                objConexion.Insert_BD_Local(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(711), insercion, "", False, "")
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -459,7 +455,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     Public Sub lanzarPrincipal()
         'redimensionamos el tamaño del formulario
         InitializeComponent()
-        col.ColorearFormulario(Me)
+        colorForm.ColorearFormulario(Me)
         ' Reads the stored design dimensions into anchoAnterior and altoAnterior, then scales
         ' every control from them to the current form size.
         redimensionador.ObtenerDimensiones(anchoAnterior, altoAnterior)
@@ -468,7 +464,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         anchoAnterior = Me.Width
         altoAnterior = Me.Height
         TraducirPantalla()
-        colorforecolor = col.Obtenercolorletra()
+        colorforecolor = colorForm.Obtenercolorletra()
     End Sub
 
     Private Sub TraducirPantalla()
@@ -483,8 +479,8 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
 #End Region
 
     Public Sub AbroConexionInformes()
-        Dim tr As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1059)
-        conexionInformes = New OleDbConnection(tr)
+        Dim cadenaConexion As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1059)
+        conexionInformes = New OleDbConnection(cadenaConexion)
     End Sub
 
 
@@ -506,12 +502,12 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
 
-                Dim myStream As String
-                myStream = openFileDialog1.FileName
+                Dim fichero As String
+                fichero = openFileDialog1.FileName
 
-                If myStream.Length > 0 Then
+                If fichero.Length > 0 Then
 
-                    Dim cs As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1400) & myStream
+                    Dim cs As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1400) & fichero
                     conexionPrincipal = New OleDbConnection(cs)
                     Try
                         conexionPrincipal.Open()
@@ -532,9 +528,7 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
     ''' separator and uppercases it.
     ''' </summary>
     Public Function obtenerNombreBD() As String
-        Dim resultado As String = ""
-        resultado = Split(System.IO.Path.GetFileName(conexionPrincipal.DataSource), A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1035))(0)
-        Return UCase(resultado)
+        Return UCase(Split(System.IO.Path.GetFileName(conexionPrincipal.DataSource), A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1035))(0))
     End Function
 
     ''' <summary>
@@ -545,19 +539,19 @@ Private Sub frmPrincipal_Load(sender As Object, e As EventArgs) Handles MyBase.L
         disco = ""
         procesador = ""
         Dim strConn As String = A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1400) + Application.StartupPath + A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1600)
-        Dim Conexion1 As OleDbConnection = New OleDbConnection(strConn)
-        Conexion1.Open()
+        Dim conexionLocal As OleDbConnection = New OleDbConnection(strConn)
+        conexionLocal.Open()
         Try
-            Dim tmp As ConexionBD = New ConexionBD(Conexion1)
-            Dim cId1 As DataTableReader = tmp.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1631))
-            If cId1.Read Then
-                disco = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1692))
-                procesador = cId1(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1703))
+            Dim bdLocal As ConexionBD = New ConexionBD(conexionLocal)
+            Dim rs As DataTableReader = bdLocal.ConsultaBD_DataTableReader(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1631))
+            If rs.Read Then
+                disco = rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1692))
+                procesador = rs(A.cd188035d643df823d8061b07a78f90de.cb12915521fa73a8e06a79dd9cbd913ee(1703))
             End If
         Finally
             ' The connection is closed here, also when a value fails to convert, so only the
             ' values read are kept.
-            Conexion1.Close()
+            conexionLocal.Close()
         End Try
     End Sub
 
