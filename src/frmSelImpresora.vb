@@ -9,7 +9,7 @@ Imports PanelTactil
 Imports System.Drawing.Printing
 
 Public Class frmSelImpresora
-    Private conexionIdioma As OleDb.OleDbConnection
+    Private conexionPrincipal As OleDb.OleDbConnection
     Private conexionInformes As OleDb.OleDbConnection
     Private redimen As Utilidades.Redimensionar
     Private colorForm As Utilidades.Colorear
@@ -18,7 +18,7 @@ Public Class frmSelImpresora
     Private anchoform As Double
     Private altoform As Double
     Private idioma As String
-    Private directorioImgBotones As String
+    Private discoProcesador As String
     Private nameBD As String
     Private tablaTraduccion As Utilidades.Idiomas
     Private colorFondo As Color
@@ -29,7 +29,7 @@ Public Class frmSelImpresora
     Public Property numCopias As Integer
     Friend WithEvents objPanel_impresoras As ObjetoPanel
     Private Shared _instance As frmSelImpresora
-    Private c As Utilidades.Comprobaciones = New Utilidades.Comprobaciones
+    Private comprobaciones As Utilidades.Comprobaciones = New Utilidades.Comprobaciones
 
     ''' <summary>
     ''' Shared single instance: the first call builds the form with the given arguments, and later
@@ -52,14 +52,14 @@ Public Class frmSelImpresora
     ''' either substring switches the workstation to "HP".
     ''' </summary>
     Public Sub New(conexion As OleDb.OleDbConnection, disco As String, proc As String, idiomaTrad As String)
-        conexionIdioma = conexion
-        objConexion = New Utilidades.ConexionBD(conexionIdioma)
+        conexionPrincipal = conexion
+        objConexion = New Utilidades.ConexionBD(conexionPrincipal)
         Me.disco = disco
         Me.procesador = proc
-        Me.colorForm = New Utilidades.Colorear(conexionIdioma, Me.disco, Me.procesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + "." + Me.GetType().ToString())
-        Me.redimen = New Utilidades.Redimensionar(conexionIdioma, Me.disco, Me.procesador)
+        Me.colorForm = New Utilidades.Colorear(conexionPrincipal, Me.disco, Me.procesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + "." + Me.GetType().ToString())
+        Me.redimen = New Utilidades.Redimensionar(conexionPrincipal, Me.disco, Me.procesador)
         Me.idioma = idiomaTrad
-        directorioImgBotones = Me.disco + Me.procesador
+        discoProcesador = Me.disco + Me.procesador
         AbroConexionInformes()
         nameBD = obtenerNombreBD()
         lanzarPrincipal()
@@ -77,10 +77,10 @@ Public Class frmSelImpresora
     Public Sub New()
         ObtenerDisco_Procesador(Me.disco, Me.procesador)
         objConexion = Utilidades.ConexionBD.AbrirConexion
-        conexionIdioma = objConexion._conexion
-        redimen = New Utilidades.Redimensionar(conexionIdioma, Me.disco, Me.procesador)
-        Me.colorForm = New Utilidades.Colorear(conexionIdioma, Me.disco, Me.procesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + "." + Me.GetType().ToString())
-        directorioImgBotones = Me.disco + Me.procesador
+        conexionPrincipal = objConexion._conexion
+        redimen = New Utilidades.Redimensionar(conexionPrincipal, Me.disco, Me.procesador)
+        Me.colorForm = New Utilidades.Colorear(conexionPrincipal, Me.disco, Me.procesador, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name + "." + Me.GetType().ToString())
+        discoProcesador = Me.disco + Me.procesador
         AbroConexionInformes()
         nameBD = obtenerNombreBD()
         Me.idioma = "ES"
@@ -120,7 +120,7 @@ Public Class frmSelImpresora
         ' other languages.
         If Not idioma = "ES" Then
             tablaTraduccion = New Utilidades.Idiomas
-            tablaTraduccion.TraducirFormulario(conexionIdioma, Me)
+            tablaTraduccion.TraducirFormulario(conexionPrincipal, Me)
         End If
     End Sub
 
@@ -145,9 +145,9 @@ Public Class frmSelImpresora
                 If sFichero.Length > 0 Then
                     Dim connString As String = "Provider = Microsoft.ACE.OLEDB.12.0;Data Source = " & sFichero
                     'Create the COnnection to the Access Database
-                    conexionIdioma = New OleDb.OleDbConnection(connString)
+                    conexionPrincipal = New OleDb.OleDbConnection(connString)
                     Try
-                        conexionIdioma.Open()
+                        conexionPrincipal.Open()
                     Catch ex As Exception
                     End Try
                 End If
@@ -159,11 +159,9 @@ Public Class frmSelImpresora
     End Sub
 
     Public Function obtenerNombreBD() As String
-        Dim sDatabaseName As String = ""
         ' Keeps the file name up to its first dot and upper-cases it, e.g.
         ' "C:\Datos\Hosteleria.mdb" gives "HOSTELERIA".
-        sDatabaseName = Split(IO.Path.GetFileName(conexionIdioma.DataSource), ".")(0)
-        Return UCase(sDatabaseName)
+        Return UCase(Split(IO.Path.GetFileName(conexionPrincipal.DataSource), ".")(0))
     End Function
 
     Public Sub ObtenerDisco_Procesador(ByRef disco As String, ByRef procesador As String)
@@ -171,19 +169,19 @@ Public Class frmSelImpresora
         ' otherwise the first row's values are used.
         disco = ""
         procesador = ""
-        Dim cadenaconexionI As String = "Provider = Microsoft.ACE.OLEDB.12.0;Data Source = " & Application.StartupPath & "\Hosteleria.mdb"
-        Dim conexionI As OleDb.OleDbConnection = New OleDb.OleDbConnection(cadenaconexionI)
-        conexionI.Open()
+        Dim cadenaConexionLocal As String = "Provider = Microsoft.ACE.OLEDB.12.0;Data Source = " & Application.StartupPath & "\Hosteleria.mdb"
+        Dim conexionLocal As OleDb.OleDbConnection = New OleDb.OleDbConnection(cadenaConexionLocal)
+        conexionLocal.Open()
         Try
-            Dim objConexion As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionI)
+            Dim bdLocal As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionLocal)
             Dim dt As DataTableReader
-            dt = objConexion.ConsultaBD_DataTableReader("select discoUSB, ProcesadorCPU from TablaPrincipal")
+            dt = bdLocal.ConsultaBD_DataTableReader("select discoUSB, ProcesadorCPU from TablaPrincipal")
             If dt.Read Then
                 disco = dt("discoUSB")
                 procesador = dt("ProcesadorCPU")
             End If
         Finally
-            conexionI.Close()
+            conexionLocal.Close()
         End Try
     End Sub
 
@@ -197,11 +195,11 @@ Public Class frmSelImpresora
         ' The new size becomes the target. The form is put back to its old size and CambiarTamaño
         ' scales from old to new; e.g. dragging from 1008x729 to 1200x729 restores 1008 wide, then
         ' calls CambiarTamaño(Me, 1008, 729, 1200, 729, True).
-        Dim factorx As Double = Me.Width
-        Dim factory As Double = Me.Height
+        Dim anchoNuevo As Double = Me.Width
+        Dim altoNuevo As Double = Me.Height
         Me.Width = anchoform
         Me.Height = altoform
-        redimen.CambiarTamaño(Me, anchoform, altoform, factorx, factory, True)
+        redimen.CambiarTamaño(Me, anchoform, altoform, anchoNuevo, altoNuevo, True)
         anchoform = Me.Width
         altoform = Me.Height
     End Sub
@@ -221,8 +219,8 @@ Public Class frmSelImpresora
     ''' </summary>
     Private Sub frmSelImpresora_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Replaces the wrapper built in the constructor with a new one over conexionIdioma.
-        objConexion = New Utilidades.ConexionBD(conexionIdioma)
+        ' Replaces the wrapper built in the constructor with a new one over conexionPrincipal.
+        objConexion = New Utilidades.ConexionBD(conexionPrincipal)
 
         CargarImpresoras()
 
@@ -265,15 +263,11 @@ Public Class frmSelImpresora
     End Sub
 
     Private Sub objPanel_impresoras_Click(sender As Object, objeto As PanelTactil.ObjetoPanel)
-        Dim obj_modosT As New PanelTactil.ObjetoPanel
-
-        obj_modosT = objeto
-
         If Not objeto Is Nothing Then
             ' Valor holds the printer name set in CargarImpresoras; it becomes the selection
             ' checked by cmdImprimir and is shown in the label. A null object leaves the previous
             ' choice unchanged.
-            impresora = obj_modosT.Valor
+            impresora = objeto.Valor
             lblImpresora.Text = impresora
         End If
 
@@ -313,7 +307,6 @@ Public Class frmSelImpresora
                                      Optional ByVal TipoLetra As FontStyle = FontStyle.Regular,
                                      Optional ByVal ColorLabel As Boolean = False, Optional ByVal MargenBotonesMesas As Boolean = False) _
                                      As ObjetoPanel
-        Dim OBJ_temp As String
         Dim objeto_panel As New ObjetoPanel()
 
         objeto_panel.VisibleLabel = visibleLabel
@@ -323,8 +316,7 @@ Public Class frmSelImpresora
         If imagen.Length > 0 Then
             If System.IO.File.Exists(Application.StartupPath & "\" & imagen) Then
                 ' Cargar imagen
-                OBJ_temp = Application.StartupPath & "\" & imagen
-                objeto_panel.ImagenPictureBox = System.Drawing.Image.FromFile(OBJ_temp)
+                objeto_panel.ImagenPictureBox = System.Drawing.Image.FromFile(Application.StartupPath & "\" & imagen)
                 objeto_panel.MostrarImagen = True
 
             End If
@@ -364,7 +356,7 @@ Public Class frmSelImpresora
 
     End Function
 
-    Private Sub cmdImprimir_Click_1(sender As Object, e As EventArgs) Handles cmdImprimir.Click
+    Private Sub cmdImprimir_Click(sender As Object, e As EventArgs) Handles cmdImprimir.Click
         ' Comprobamos que hay impresora seleccionada
         If impresora.Length > 0 And txtCopias.Text.Length > 0 Then
             ' Una vez seleccionada entonces se imprime la etiqueta
@@ -424,7 +416,7 @@ Public Class frmSelImpresora
                 ' txtCopias_Keypress.
                 Select Case txtTemp.Name
                     Case "txtCopias"
-                        caracter = c.textoSoloNumeros(boton.Tag)
+                        caracter = comprobaciones.textoSoloNumeros(boton.Tag)
                 End Select
                 codigoAscii = Asc(caracter)
             End If
@@ -451,7 +443,7 @@ Public Class frmSelImpresora
     Private Sub txtCopias_Keypress(sender As Object, e As KeyPressEventArgs) Handles _
         txtCopias.KeyPress
         ' Typed keys are filtered the same way as keypad keys for this box.
-        e.KeyChar = c.textoSoloNumeros(e.KeyChar)
+        e.KeyChar = comprobaciones.textoSoloNumeros(e.KeyChar)
     End Sub
 
     Private Sub Button_Click(sender As Object, e As EventArgs) Handles Button30.Click, Button29.Click,
