@@ -53,8 +53,8 @@ Public Class frmPrincipal
 
 
     ''' <summary>
-    ''' Order matters: colorForm, redimensionador and idioma must be set before lanzarPrincipal uses them,
-    ''' and conexionPrincipal before obtenerNombreBD reads its DataSource.
+    ''' Order matters: colorForm, redimensionador and idioma must be set before lanzarPrincipal uses
+    ''' them, and conexionPrincipal before obtenerNombreBD reads its DataSource.
     ''' </summary>
     Public Sub New(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String)
         Me.conexionPrincipal = conexion
